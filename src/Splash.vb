@@ -1,0 +1,5 @@
+Public Class Splash
+    Private Sub Splash_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        lblVersion.Text = "Version " & Application.ProductVersion
+    End Sub
+End Class

@@ -1,0 +1,74 @@
+Imports System.IO
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Answers the modal windows that the program opens, and reads what the stand-ins write.
+''' </summary>
+Friend Module UI
+    ''' <summary>
+    ''' Runs action. While it runs, a timer looks for a shown window that answer takes (answer
+    ''' returns True); it is answered once.
+    ''' </summary>
+    Sub WhileOpen(action As Action, answer As Func(Of Form, Boolean))
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                   If f.Visible AndAlso t.Enabled Then
+                                       t.Stop()
+                                       If Not answer(f) Then t.Start()
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        action()
+        t.Dispose()
+    End Sub
+
+    ''' <summary>Runs action and answers the dialog of type T that it opens.</summary>
+    Sub Answer(Of T As Form)(action As Action, handle As Action(Of T))
+        WhileOpen(action, Function(f)
+                              If Not TypeOf f Is T Then Return False
+                              handle(DirectCast(f, T))
+                              Return True
+                          End Function)
+    End Sub
+
+    ''' <summary>
+    ''' Runs action, answers the first message box with the button of that text and returns the
+    ''' message, or Nothing when none was shown.
+    ''' </summary>
+    Function Message(action As Action, Optional button As String = "OK") As String
+        Dim text As String = Nothing
+        WhileOpen(action, Function(f)
+                              If f.GetType().Name <> "MessageBoxForm" Then Return False
+                              text = CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
+                              f.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = button).PerformClick()
+                              Return True
+                          End Function)
+        Return text
+    End Function
+
+    ''' <summary>Runs action and returns what was written to standard output meanwhile.</summary>
+    Function Output(action As Action) As String
+        Dim saved = Console.Out
+        Dim w As New StringWriter
+        Console.SetOut(w)
+        Try
+            action()
+        Finally
+            Console.SetOut(saved)
+        End Try
+        Return w.ToString()
+    End Function
+
+    ''' <summary>Pumps messages for the given time, so that timers tick.</summary>
+    Sub Pump(milliseconds As Integer)
+        Dim until = Date.Now.AddMilliseconds(milliseconds)
+        While Date.Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+    End Sub
+End Module
