@@ -1,0 +1,60 @@
+Imports System.Reflection
+
+Public Class TemplateTests
+    Private Shared Sub Click(c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Sub CreateOpensTheChosenTemplate()
+        Using f As New Form1
+            f.Show()
+            f.ListBox1.SelectedIndex = 1
+            Dim shown As String = "none"
+            Dim out = Output(Sub() shown = Message(Sub() f.btnCreateEmail.PerformClick()))
+            Assert.Null(shown)
+            Assert.Contains("Outlook: new message from template ", out)
+            Assert.Contains("/General Communication.oft" & vbLf & "Subject: General Communication", out.Replace(vbCrLf, vbLf))
+        End Using
+    End Sub
+
+    <Fact>
+    Sub TrayMenuOpensTheTemplate()
+        Using f As New Form1
+            Dim out = Output(Sub() f.RequestATemplateToolStripMenuItem.PerformClick())
+            Assert.Contains("Request For Template.oft", out)
+            Assert.Contains("Please create a new email template", out)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub QuickPanelOpensTheTemplateAndHides()
+        Using p As New ShortForm
+            p.Show()
+            Dim out = Output(Sub() Click(p.Label5))
+            Assert.Contains("Request For Review.oft" & Environment.NewLine & "Subject: Request For Review", out)
+            Assert.False(p.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub FeedbackOpensTheAddressInTheBrowser()
+        Using f As New Form1
+            Dim out = Output(Sub() f.FeedbackToolStripMenuItem.PerformClick())
+            Assert.Equal("Browser: opened " & f.FeedbackURL, out.Trim())
+        End Using
+    End Sub
+
+    <Fact>
+    Sub MissingTemplateShowsTheProgramsMessage()
+        Using f As New Form1
+            f.Show()
+            f.ApplicationPath = "file:/nowhere"
+            f.ListBox1.SelectedIndex = 0
+            Dim shown As String = Nothing
+            Dim out = Output(Sub() shown = Message(Sub() f.btnCreateEmail.PerformClick()))
+            Assert.StartsWith("The selected template cannot be located.", shown)
+            Assert.Equal("", out)
+        End Using
+    End Sub
+End Class
