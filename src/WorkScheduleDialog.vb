@@ -8,7 +8,7 @@ Public Class WorkScheduleDialog
     Private Sub WorkScheduleDialog_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Without saved locations the day combos stay empty, and btnSend_Click then refuses to
         ' continue because every day's Text is "".
-        If Not My.Settings.WorkingLocations Is Nothing Then
+        If Not My.Settings.WorkingLocations Is Nothing AndAlso My.Settings.WorkingLocations.Count > 0 Then
             cbMonday.Items.AddRange(My.Settings.WorkingLocations.ToArray)
             cbTuesday.Items.AddRange(My.Settings.WorkingLocations.ToArray)
             cbWednesday.Items.AddRange(My.Settings.WorkingLocations.ToArray)

@@ -26,13 +26,16 @@ Friend Module UI
         t.Dispose()
     End Sub
 
-    ''' <summary>Runs action and answers the dialog of type T that it opens.</summary>
+    ''' <summary>Runs action, answers the dialog of type T that it opens and disposes it.</summary>
     Sub Answer(Of T As Form)(action As Action, handle As Action(Of T))
+        Dim answered As Form = Nothing
         WhileOpen(action, Function(f)
                               If Not TypeOf f Is T Then Return False
+                              answered = f
                               handle(DirectCast(f, T))
                               Return True
                           End Function)
+        answered?.Dispose() ' A dialog that the program never disposes would be finalized on unload, which Mono cannot do.
     End Sub
 
     ''' <summary>
