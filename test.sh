@@ -3,4 +3,4 @@
 set -eu
 cd "$(dirname "$0")"
 dotnet build tests/JalsaTix.Tests.vbproj -c Release
-mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe tests/bin/Release/net48/JalsaTix.Tests.dll
+timeout 900 mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe tests/bin/Release/net48/JalsaTix.Tests.dll

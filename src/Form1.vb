@@ -32,8 +32,8 @@ Public Class Form1
     ''' Read by both Timer1_Tick and CheckForUpdates. The file's text is compared with
     ''' Application.ProductVersion by substring.
     ''' </summary>
-    Public Property ServerVersion As String = "https://documentation.example/Help/SelvoTix/SelvoTix_Tools/EmailTemplates/version.txt"
-    Public Property EmailTemplatesExecutable As String = "https://documentation.example/Help/SelvoTix/SelvoTix_Tools/EmailTemplates/EmailTemplatesSetup.msi"
+    Public Property ServerVersion As String = My.Settings.UpdateFolder & "version.txt"
+    Public Property EmailTemplatesExecutable As String = My.Settings.UpdateFolder & "EmailTemplatesSetup.msi"
     'End Holder for URLs, Release Notes, Messages, etc. (ie any strings in subs / functions that do not require a variable holder.)
 
 

@@ -1,7 +1,10 @@
 Public Class ScheduleTests
+    Public Sub New()
+        Fresh()
+    End Sub
+
     Private Shared Sub SaveSchedule()
         With JalsaTix.My.Settings
-            .Reset()
             .WorkingLocations = New ArrayList From {"Office", "Home"}
             .EmailRecipients = New ArrayList From {"ann@team.example", "bob@team.example"}
             .EmailSubject = "John's schedule for "
@@ -12,7 +15,7 @@ Public Class ScheduleTests
     ''' <summary>Opens the dialog from "Launch Work Schedule Creator" and Create, answers it and closes it.</summary>
     Private Shared Sub OpenSchedule(handle As Action(Of WorkScheduleDialog))
         Using f As New Form1
-            f.Show()
+            Shown(f)
             f.ListBox1.SelectedIndex = 6
             Answer(Of WorkScheduleDialog)(Sub() f.btnCreateEmail.PerformClick(),
                                           Sub(d)
@@ -27,7 +30,7 @@ Public Class ScheduleTests
     <InlineData(False, "saved", "Save schedule in calendar", "You will need to open it and click Send")>
     Sub AppointmentGoesToTheTickedRecipients(send As Boolean, action As String, caption As String, confirmation As String)
         SaveSchedule()
-        Dim subject = "", shown = "", out = ""
+        Dim subject = "", said = "", out = ""
         OpenSchedule(Sub(d)
                          Assert.Equal({"Office", "Home"}, d.cbMonday.Items.Cast(Of String))
                          Assert.Equal("Building 2", d.txtLocation.Text)
@@ -36,10 +39,10 @@ Public Class ScheduleTests
                          If send Then d.RadioButton1.Checked = True Else d.RadioButton2.Checked = True
                          Assert.Equal(caption, d.btnSend.Text)
                          subject = "John's schedule for week starting " & d.DateTimePicker1.Value.Date
-                         out = Output(Sub() shown = Message(Sub() d.btnSend.PerformClick()))
+                         out = Output(Sub() said = Message(Sub() d.btnSend.PerformClick()))
                          Assert.True(d.IsDisposed OrElse Not d.Visible)
                      End Sub)
-        Assert.Contains(confirmation, shown)
+        Assert.Contains(confirmation, said)
         Assert.StartsWith("Outlook: appointment " & action & Environment.NewLine & "  Subject: " & subject & Environment.NewLine & "  Location: Building 2", out)
         Assert.Contains("All day: True", out)
         Assert.Contains("Busy status: olFree", out)
@@ -51,13 +54,12 @@ Public Class ScheduleTests
 
     <Fact>
     Sub NothingIsCreatedWithoutStatusesOrDeliveryMethod()
-        JalsaTix.My.Settings.Reset()
-        Dim shown = "", out = ""
-        out = Output(Sub() OpenSchedule(Sub(d) shown = Message(Sub() d.btnSend.PerformClick())))
-        Assert.Equal("Please make certain all days have a status entered.", shown)
+        Dim said = "", out = ""
+        out = Output(Sub() OpenSchedule(Sub(d) said = Message(Sub() d.btnSend.PerformClick())))
+        Assert.Equal("Please make certain all days have a status entered.", said)
         SaveSchedule()
-        out &= Output(Sub() OpenSchedule(Sub(d) shown = Message(Sub() d.btnSend.PerformClick())))
-        Assert.Equal("You must select a delivery method (Send or Save).", shown)
+        out &= Output(Sub() OpenSchedule(Sub(d) said = Message(Sub() d.btnSend.PerformClick())))
+        Assert.Equal("You must select a delivery method (Send or Save).", said)
         Assert.Equal("", out)
     End Sub
 
@@ -74,7 +76,7 @@ Public Class ScheduleTests
     Sub DialogOpensAfterAllLocationsWereDeleted()
         SaveSchedule()
         Using o As New Options
-            o.Show()
+            Shown(o)
             o.ListBox1.SelectedIndex = 1
             o.btnDeleteAll.PerformClick()
         End Using

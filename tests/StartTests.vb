@@ -1,14 +1,17 @@
 Imports System.Reflection
 
 Public Class StartTests
+    Public Sub New()
+        Fresh()
+    End Sub
+
     <Fact>
     Sub ProgramStartsWithItsMainWindow()
-        JalsaTix.My.Settings.Reset()
         Dim app = JalsaTix.My.Application
         Const Hidden = BindingFlags.NonPublic Or BindingFlags.Instance
         app.GetType().GetMethod("OnCreateMainForm", Hidden).Invoke(app, Nothing)
         Dim main = Assert.IsType(Of Form1)(app.GetType().GetProperty("MainForm", Hidden).GetValue(app))
-        main.Show()
+        Shown(main)
         Assert.Equal("SelvoTix Email Templates", main.Text)
         Assert.Equal({"DITA-XML Notification", "General Communication", "Publication Update", "Request for Review", "Team Communication", "Vasont Communication", "Launch Work Schedule Creator"}, main.ListBox1.Items.Cast(Of String))
         Assert.Equal("Current Version: 1.0.0.0", main.ToolStripStatusLabel1.Text)
@@ -18,7 +21,7 @@ Public Class StartTests
     <Fact>
     Sub ChoosingAnItemShowsItsIntendedUsage()
         Using f As New Form1
-            f.Show()
+            Shown(f)
             f.ListBox1.SelectedIndex = 2
             Assert.Equal(f.SelectedPubUpdate, f.TextBox1.Text)
             Assert.EndsWith("\Publication Update.oft", f.SelectedTemplate)
@@ -31,7 +34,7 @@ Public Class StartTests
     <Fact>
     Sub AboutShowsNameVersionAndCopyright()
         Using f As New Form1
-            f.Show()
+            Shown(f)
             Dim about As String = Nothing
             Answer(Of ReleaseNotes)(Sub() f.AboutReleaseNotesToolStripMenuItem.PerformClick(),
                                     Sub(d)

@@ -1,6 +1,10 @@
 Imports System.Reflection
 
 Public Class TemplateTests
+    Public Sub New()
+        Fresh()
+    End Sub
+
     Private Shared Sub Click(c As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
@@ -8,11 +12,11 @@ Public Class TemplateTests
     <Fact>
     Sub CreateOpensTheChosenTemplate()
         Using f As New Form1
-            f.Show()
+            Shown(f)
             f.ListBox1.SelectedIndex = 1
-            Dim shown As String = "none"
-            Dim out = Output(Sub() shown = Message(Sub() f.btnCreateEmail.PerformClick()))
-            Assert.Null(shown)
+            Dim said As String = "none"
+            Dim out = Output(Sub() said = Message(Sub() f.btnCreateEmail.PerformClick()))
+            Assert.Null(said)
             Assert.Contains("Outlook: new message from template ", out)
             Assert.Contains("/General Communication.oft" & vbLf & "Subject: General Communication", out.Replace(vbCrLf, vbLf))
         End Using
@@ -30,11 +34,12 @@ Public Class TemplateTests
     <Fact>
     Sub QuickPanelOpensTheTemplateAndHides()
         Using p As New ShortForm
-            p.Show()
+            Shown(p)
             Dim out = Output(Sub() Click(p.Label5))
             Assert.Contains("Request For Review.oft" & Environment.NewLine & "Subject: Request For Review", out)
             Assert.False(p.Visible)
         End Using
+        JalsaTix.My.Forms.Form1 = Nothing ' Disposes the default instance that the panel asked for its folder.
     End Sub
 
     <Fact>
@@ -48,12 +53,12 @@ Public Class TemplateTests
     <Fact>
     Sub MissingTemplateShowsTheProgramsMessage()
         Using f As New Form1
-            f.Show()
+            Shown(f)
             f.ApplicationPath = "file:/nowhere"
             f.ListBox1.SelectedIndex = 0
-            Dim shown As String = Nothing
-            Dim out = Output(Sub() shown = Message(Sub() f.btnCreateEmail.PerformClick()))
-            Assert.StartsWith("The selected template cannot be located.", shown)
+            Dim said As String = Nothing
+            Dim out = Output(Sub() said = Message(Sub() f.btnCreateEmail.PerformClick()))
+            Assert.StartsWith("The selected template cannot be located.", said)
             Assert.Equal("", out)
         End Using
     End Sub

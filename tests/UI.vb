@@ -1,12 +1,15 @@
 Imports System.IO
 Imports System.Reflection
 
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+<Assembly: CollectionBehavior(DisableTestParallelization:=True, MaxParallelThreads:=1)> ' One thread for all the windows, as in the program.
 
 ''' <summary>
 ''' Answers the modal windows that the program opens, and reads what the stand-ins write.
 ''' </summary>
 Friend Module UI
+    ''' <summary>The update server that the tests point the program at; UpdateTests starts it.</summary>
+    Public Const UpdateServer = "http://127.0.0.1:18089/"
+
     ''' <summary>
     ''' Runs action. While it runs, a timer looks for a shown window that answer takes (answer
     ''' returns True); it is answered once.
@@ -65,6 +68,22 @@ Friend Module UI
         End Try
         Return w.ToString()
     End Function
+
+    ''' <summary>
+    ''' Each test starts from the default settings, with the pointer off the windows: Mono 6.8 sends the
+    ''' pointer's events to a window even after its form is disposed, and fails there.
+    ''' </summary>
+    Sub Fresh()
+        JalsaTix.My.Settings.Reset()
+        JalsaTix.My.Settings("UpdateFolder") = UpdateServer
+        Cursor.Position = Point.Empty
+    End Sub
+
+    ''' <summary>Shows the form and lets it take the window manager's first events while it lives.</summary>
+    Sub Shown(f As Form)
+        f.Show()
+        Pump(100)
+    End Sub
 
     ''' <summary>Pumps messages for the given time, so that timers tick.</summary>
     Sub Pump(milliseconds As Integer)

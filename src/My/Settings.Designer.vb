@@ -233,6 +233,15 @@ Namespace My
                 Me("CameFromScheduleDialog") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://documentation.example/Help/SelvoTix/SelvoTix_Tools/EmailTemplates/")>  _
+        Public ReadOnly Property UpdateFolder() As String
+            Get
+                Return CType(Me("UpdateFolder"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
