@@ -109,6 +109,5 @@ Public Class OptionsTests
             Assert.False(f.Visible)
             Assert.Equal(FormWindowState.Minimized, f.WindowState)
         End Using
-        JalsaTix.My.Settings.MinimizeWhenClosed = False
     End Sub
 End Class
