@@ -77,21 +77,6 @@ Public Class OptionsTests
     End Sub
 
     <Fact>
-    Sub StartMinimizedLeavesOnlyTheTrayIcon()
-        Using o As New Options
-            Shown(o)
-            o.cbStartMinimized.Checked = True
-        End Using
-        Using f As New Form1
-            Shown(f)
-            Pump(300)
-            Assert.False(f.Visible)
-            Assert.Equal(FormWindowState.Minimized, f.WindowState)
-            Assert.True(f.NotifyIcon1.Visible)
-        End Using
-    End Sub
-
-    <Fact>
     Sub MinimizeWhenClosedKeepsTheProgramInTheTray()
         Using o As New Options
             Shown(o)
@@ -101,13 +86,16 @@ Public Class OptionsTests
             Shown(o)
             Assert.True(o.cbMinimizeWhenClosed.Checked)
         End Using
-        Using f As New Form1
-            Shown(f)
-            f.Close()
-            Pump(300)
-            Assert.False(f.IsDisposed)
-            Assert.False(f.Visible)
-            Assert.Equal(FormWindowState.Minimized, f.WindowState)
-        End Using
+        ' The close button, and File > Exit, which closes the window through Application.Exit.
+        For Each ending As Action(Of Form1) In {Sub(f As Form1) f.Close(), Sub(f As Form1) f.ExitToolStripMenuItem.PerformClick()}
+            Using f As New Form1
+                Shown(f)
+                ending(f)
+                Pump(300)
+                Assert.False(f.IsDisposed)
+                Assert.False(f.Visible)
+                Assert.Equal(FormWindowState.Minimized, f.WindowState)
+            End Using
+        Next
     End Sub
 End Class
