@@ -40,7 +40,7 @@ Public Class OptionsTests
             o.txtNewWorkingLocation.Text = "Home"
             o.Button1.PerformClick()
             o.txtNewWorkingLocation.Text = "Lab"
-            GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(o.txtNewWorkingLocation, {New KeyPressEventArgs(ChrW(Keys.Return))})
+            Raise(o.txtNewWorkingLocation, "OnKeyPress", New KeyPressEventArgs(ChrW(Keys.Return)))
             o.listWorkingLocations.SelectedIndex = 0
             o.btnDeleteSelection.PerformClick()
         End Using

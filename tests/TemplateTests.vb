@@ -1,12 +1,6 @@
-Imports System.Reflection
-
 Public Class TemplateTests
     Public Sub New()
         Fresh()
-    End Sub
-
-    Private Shared Sub Click(c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
     <Fact>
@@ -35,7 +29,7 @@ Public Class TemplateTests
     Sub QuickPanelOpensTheTemplateAndHides()
         Using p As New ShortForm
             Shown(p)
-            Dim out = Output(Sub() Click(p.Label5))
+            Dim out = Output(Sub() Raise(p.Label5, "OnClick", EventArgs.Empty))
             Assert.Contains("Request For Review.oft" & Environment.NewLine & "Subject: Request For Review", out)
             Assert.False(p.Visible)
         End Using

@@ -56,6 +56,11 @@ Friend Module UI
         Return text
     End Function
 
+    ''' <summary>Calls a control's protected On... method, as the user's click or key does.</summary>
+    Sub Raise(c As Control, method As String, e As EventArgs)
+        GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
+    End Sub
+
     ''' <summary>Runs action and returns what was written to standard output meanwhile.</summary>
     Function Output(action As Action) As String
         Dim saved = Console.Out
