@@ -463,6 +463,7 @@ ErrorHandler:
             Me.WindowState = FormWindowState.Minimized
             e.Cancel = True
         End If
+        NotifyIcon1.Visible = e.Cancel ' Closing: the tray icon goes first. Under Mono, disposing it while visible shows it again, and its finalizer then holds up the end of the process.
 
     End Sub
 
@@ -495,12 +496,23 @@ ErrorHandler:
 
     ''' <summary>
     ''' MouseClick fires for any button, right clicks included. ShowDialog blocks, so the TopMost
-    ''' and Focus lines run only after ShortForm has closed.
+    ''' and Focus lines run only after ShortForm has closed or hidden itself. ShowDialog ends then
+    ''' as on Windows with the lines after it: under Mono it leaves the forms that it disabled
+    ''' disabled when the panel hides itself, and when the panel's exit or the tray menu's Exit
+    ''' called Application.Exit during it, the quit reached only the panel's loop (the main window
+    ''' is disposed by then, so the program's loop is told to quit without it).
     ''' </summary>
     Private Sub NotifyIcon1_MouseClick(sender As Object, e As MouseEventArgs) Handles NotifyIcon1.MouseClick
         Dim f As ShortForm
         f = New ShortForm
+        Dim enabledForms = Application.OpenForms.Cast(Of Form).Where(Function(o) o.Enabled).ToList()
         f.ShowDialog()
+        If IsDisposed Then
+            My.Application.ApplicationContext.MainForm = Nothing
+            Application.Exit()
+        Else
+            enabledForms.ForEach(Sub(o) o.Enabled = True)
+        End If
         f.TopMost = True
         f.TopMost = False
         f.Focus()
