@@ -2,7 +2,8 @@
 # Builds and starts the program under Mono, with what it needs from stubs/ and from the Windows host:
 # the Run key in Mono's registry; the update server's stand-in, a static file server on 127.0.0.1
 # (port UPDATE_PORT, 8765 by default) for stubs/update-server, set in JalsaTix.exe.config and ended
-# with the program; and, where there is no display, an Xvfb of its own (:98) with openbox.
+# with the program; and, where there is no display, an Xvfb of its own (:98) with openbox and trayer
+# (a system tray for the tray icon).
 set -eu
 cd "$(dirname "$0")"
 dotnet build src/JalsaTix.vbproj -c Release >/dev/null
@@ -15,6 +16,7 @@ if [ -z "${DISPLAY:-}" ]; then
   export DISPLAY=:98
   sleep 1
   openbox >/dev/null 2>&1 & pids+=($!)
+  trayer --edge top --align right --widthtype request --height 32 >/dev/null 2>&1 & pids+=($!)
 fi
 port=${UPDATE_PORT:-8765}
 python3 -m http.server "$port" --bind 127.0.0.1 --directory stubs/update-server >/dev/null 2>&1 & pids+=($!)

@@ -26,14 +26,15 @@ Public Class TemplateTests
     End Sub
 
     <Fact>
-    Sub QuickPanelOpensTheTemplateAndHides()
-        Using p As New ShortForm
-            Shown(p)
-            Dim out = Output(Sub() Raise(p.Label5, "OnClick", EventArgs.Empty))
-            Assert.Contains("Request For Review.oft" & Environment.NewLine & "Subject: Request For Review", out)
-            Assert.False(p.Visible)
-        End Using
-        JalsaTix.My.Forms.Form1 = Nothing ' Disposes the default instance that the panel asked for its folder.
+    Sub QuickPanelOpensTheTemplateAndTheMainWindowWorksAfterIt()
+        Dim f = JalsaTix.My.Forms.Form1 ' The main window as the program makes it; the panel reads its folder there.
+        Shown(f)
+        Dim out = ""
+        Answer(Of ShortForm)(Sub() Raise(f.NotifyIcon1, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)),
+                             Sub(p) out = Output(Sub() Raise(p.Label5, "OnClick", EventArgs.Empty)))
+        Assert.Contains("Request For Review.oft" & Environment.NewLine & "Subject: Request For Review", out)
+        Assert.True(f.Enabled)
+        JalsaTix.My.Forms.Form1 = Nothing
     End Sub
 
     <Fact>

@@ -56,9 +56,9 @@ Friend Module UI
         Return text
     End Function
 
-    ''' <summary>Calls a control's protected On... method, as the user's click or key does.</summary>
-    Sub Raise(c As Control, method As String, e As EventArgs)
-        GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
+    ''' <summary>Calls a control's or the tray icon's own On... method, as the user's click or key does.</summary>
+    Sub Raise(c As Object, method As String, e As EventArgs)
+        c.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
     End Sub
 
     ''' <summary>Runs action and returns what was written to standard output meanwhile.</summary>
