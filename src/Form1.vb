@@ -320,10 +320,16 @@ ErrorHandler:
         End If
     End Sub
 
+    ''' <summary>
+    ''' Form1_SizeChanged is let go while the window comes back: under Mono, showing the hidden
+    ''' window raises SizeChanged while the window manager still reports it minimized, which hid it
+    ''' again. On Windows the window is not minimized by then and the handler does nothing.
+    ''' </summary>
     Private Sub RestoreToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RestoreToolStripMenuItem.Click
+        RemoveHandler SizeChanged, AddressOf Form1_SizeChanged
         Me.Visible = True 'Show the windows taskbar icon
         Me.WindowState = FormWindowState.Normal 'Restore the Window
-
+        AddHandler SizeChanged, AddressOf Form1_SizeChanged
     End Sub
 
     Private Sub GeneralCommunicationToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GeneralCommunicationToolStripMenuItem.Click

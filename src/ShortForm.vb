@@ -18,13 +18,12 @@ Public Class ShortForm
 
     Private Sub picRestore_Click(sender As Object, e As EventArgs) Handles picRestore.Click
         With Form1
-            .Show()
+            ' Shows Form1 and undoes a minimized state, as the tray menu's Restore Window does.
+            .RestoreToolStripMenuItem.PerformClick()
             ' Setting TopMost on and then off brings Form1 to the front without leaving it always
             ' on top.
             .TopMost = True
             .TopMost = False
-            ' Undoes a minimized state, which Show alone leaves as it is.
-            .WindowState = FormWindowState.Normal
         End With
         Me.Hide()
     End Sub
