@@ -53,7 +53,9 @@ Public Class Form1
         ToolStripStatusLabel1.Text = "Current Version: " & Application.ProductVersion 'Sets the Status Bar / Label text to the version
 
         If My.Settings.StartMinimized = True Then 'If setting is true, minimize the program on load
-            Me.ShowInTaskbar = False 'Hide from the taskbar
+            ' Under Mono, setting ShowInTaskbar while the window is being shown makes the window again
+            ' and leaves the first one on the screen, so it is left as it is there.
+            If Type.GetType("Mono.Runtime") Is Nothing Then Me.ShowInTaskbar = False 'Hide from the taskbar
             Me.WindowState = FormWindowState.Minimized
 
         End If
