@@ -77,6 +77,35 @@ Public Class OptionsTests
     End Sub
 
     <Fact>
+    Sub StartMinimizedLeavesOnlyTheTrayIcon()
+        Using o As New Options
+            Shown(o)
+            o.cbStartMinimized.Checked = True
+        End Using
+        Using f As New Form1
+            Shown(f)
+            Pump(300)
+            Assert.False(f.Visible)
+            Assert.Equal(FormWindowState.Minimized, f.WindowState)
+            Assert.True(f.NotifyIcon1.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub RestoreWindowBringsTheMinimizedWindowBackInOneClick()
+        Using f As New Form1
+            Shown(f)
+            f.WindowState = FormWindowState.Minimized
+            Pump(300)
+            Assert.False(f.Visible)
+            f.RestoreToolStripMenuItem.PerformClick()
+            Pump(300)
+            Assert.True(f.Visible)
+            Assert.Equal(FormWindowState.Normal, f.WindowState)
+        End Using
+    End Sub
+
+    <Fact>
     Sub MinimizeWhenClosedKeepsTheProgramInTheTray()
         Using o As New Options
             Shown(o)
