@@ -138,11 +138,11 @@ Public Class WorkScheduleDialog
         ' date is formatted using the current culture.
         oAppointmentItem.Subject = My.Settings.EmailSubject & "week starting " & DateTimePicker1.Value.Date
         oAppointmentItem.Location = My.Settings.EmailLocation
-        oAppointmentItem.Body = "Mon: " & cbMonday.SelectedItem.ToString & vbNewLine &
-            "Tue: " & cbTuesday.SelectedItem.ToString & vbNewLine &
-            "Wed: " & cbWednesday.SelectedItem.ToString & vbNewLine &
-            "Thu: " & cbThursday.SelectedItem.ToString & vbNewLine &
-            "Fri: " & cbFriday.SelectedItem.ToString & vbNewLine
+        oAppointmentItem.Body = "Mon: " & cbMonday.Text & vbNewLine &
+            "Tue: " & cbTuesday.Text & vbNewLine &
+            "Wed: " & cbWednesday.Text & vbNewLine &
+            "Thu: " & cbThursday.Text & vbNewLine &
+            "Fri: " & cbFriday.Text & vbNewLine
         oAppointmentItem.Start = Convert.ToDateTime(DateTimePicker1.Value)
         oAppointmentItem.End = Convert.ToDateTime(DateTimePicker2.Value)
         oAppointmentItem.AllDayEvent = True

@@ -35,6 +35,7 @@ Public Class ScheduleTests
                          Assert.Equal({"Office", "Home"}, d.cbMonday.Items.Cast(Of String))
                          Assert.Equal("Building 2", d.txtLocation.Text)
                          d.cbTuesday.SelectedIndex = 1
+                         d.cbWednesday.Text = "Client site" ' Typed in: a Text with no SelectedItem.
                          d.CheckedListBox1.SetItemChecked(1, True)
                          If send Then d.RadioButton1.Checked = True Else d.RadioButton2.Checked = True
                          Assert.Equal(caption, d.btnSend.Text)
@@ -49,7 +50,7 @@ Public Class ScheduleTests
         Assert.Contains("Reminder: False, 0 minutes", out)
         Assert.Contains("Recipient: bob@team.example (olRequired)", out)
         Assert.DoesNotContain("ann@", out)
-        Assert.Contains("Mon: Office" & vbNewLine & "Tue: Home" & vbNewLine & "Wed: Office", out)
+        Assert.Contains("Mon: Office" & vbNewLine & "Tue: Home" & vbNewLine & "Wed: Client site" & vbNewLine & "Thu: Office", out)
     End Sub
 
     <Fact>
