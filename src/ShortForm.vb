@@ -6,13 +6,13 @@ Public Class ShortForm
         Dim lStartPoint As Integer = Screen.PrimaryScreen.WorkingArea.Width
         ' Fixed y, so the bottom edge sits on the bottom of the working area, above the taskbar.
         Dim lEndPoint As Integer = Screen.PrimaryScreen.WorkingArea.Height - Me.Height
-        ' Slides in from the right edge one pixel per step until the right edge meets the working
-        ' area's right edge. Example: a 1920-pixel-wide working area and the 240-pixel designer
-        ' width start x at 1920 and stop at 1680 after 240 steps.
-        Do Until lStartPoint = Screen.PrimaryScreen.WorkingArea.Width - Me.Width
-            lStartPoint -= 1
-            Me.Location = New Point(lStartPoint, lEndPoint)
-        Loop
+        ' Placed where the slide-in from the right edge that was here ended: the right edge on the
+        ' working area's right edge (a 1920-pixel-wide working area and the 240-pixel designer width
+        ' give x 1680); the panel was hidden while it slid. Under Mono, each step, and the size
+        ' beyond MaximumSize that its autoscaling gives, came back late from the window manager as a
+        ' move by the user, which closed the tray menu that a right click opens with the panel.
+        Me.Location = New Point(lStartPoint - Me.Width, lEndPoint)
+        Me.Size = Me.MaximumSize
         Me.Visible = True
     End Sub
 
