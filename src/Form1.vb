@@ -325,7 +325,7 @@ ErrorHandler:
     ''' <summary>
     ''' Form1_SizeChanged is let go while the window comes back: under Mono, showing the hidden
     ''' window raises SizeChanged while the window manager still reports it minimized, which hid it
-    ''' again. On Windows the window is not minimized by then and the handler does nothing.
+    ''' again. On Windows, SizeChanged comes here only in the Normal state, where it does nothing.
     ''' </summary>
     Private Sub RestoreToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RestoreToolStripMenuItem.Click
         RemoveHandler SizeChanged, AddressOf Form1_SizeChanged
@@ -503,12 +503,11 @@ ErrorHandler:
     End Sub
 
     ''' <summary>
-    ''' MouseClick fires for any button, right clicks included. ShowDialog blocks, so the TopMost
-    ''' and Focus lines run only after ShortForm has closed or hidden itself. ShowDialog ends then
-    ''' as on Windows with the lines after it: under Mono it leaves the forms that it disabled
-    ''' disabled when the panel hides itself, and when the panel's exit or the tray menu's Exit
-    ''' called Application.Exit during it, the quit reached only the panel's loop (the main window
-    ''' is disposed by then, so the program's loop is told to quit without it).
+    ''' MouseClick fires for any button, right clicks included. ShowDialog blocks, so the lines
+    ''' after it run only after ShortForm has closed or hidden itself. Under Mono, ShowDialog then
+    ''' leaves the forms that it disabled disabled, and an Application.Exit during it (the panel's
+    ''' exit, the tray menu's Exit) ends only the panel's loop, with the main window disposed; so
+    ''' the forms are enabled again, or the program's loop is told to quit, as on Windows.
     ''' </summary>
     Private Sub NotifyIcon1_MouseClick(sender As Object, e As MouseEventArgs) Handles NotifyIcon1.MouseClick
         Dim f As ShortForm
