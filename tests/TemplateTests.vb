@@ -29,10 +29,14 @@ Public Class TemplateTests
     Sub QuickPanelOpensTheTemplateAndTheMainWindowWorksAfterIt()
         Dim f = JalsaTix.My.Forms.Form1 ' The main window as the program makes it; the panel reads its folder there.
         Shown(f)
-        Dim out = ""
+        Dim out = "", hidden = False
         Answer(Of ShortForm)(Sub() Raise(f.NotifyIcon1, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)),
-                             Sub(p) out = Output(Sub() Raise(p.Label5, "OnClick", EventArgs.Empty)))
+                             Sub(p)
+                                 out = Output(Sub() Raise(p.Label5, "OnClick", EventArgs.Empty))
+                                 hidden = Not p.Visible
+                             End Sub)
         Assert.Contains("Request For Review.oft" & Environment.NewLine & "Subject: Request For Review", out)
+        Assert.True(hidden)
         Assert.True(f.Enabled)
         JalsaTix.My.Forms.Form1 = Nothing
     End Sub
