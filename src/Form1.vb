@@ -29,8 +29,8 @@ Public Class Form1
     ''' </summary>
     Public ApplicationPath As String = IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase)
     ''' <summary>
-    ''' Read by both Timer1_Tick and CheckForUpdates. The file's text is compared with
-    ''' Application.ProductVersion by substring.
+    ''' Read by both Timer1_Tick and CheckForUpdates. The file's text, without the spaces and line
+    ''' breaks around it, is compared with Application.ProductVersion.
     ''' </summary>
     Public Property ServerVersion As String = My.Settings.UpdateFolder & "version.txt"
     Public Property EmailTemplatesExecutable As String = My.Settings.UpdateFolder & "EmailTemplatesSetup.msi"
@@ -70,6 +70,7 @@ Public Class Form1
         Dim f As ReleaseNotes 'Sets the Form / Dialog to use as ReleaseNotes
         f = New ReleaseNotes 'What dialog to use? ReleaseNotes.vb
         f.ShowDialog() 'Show the dialog
+        f.Dispose()
         CenterToScreen() 'Centers the Form to the center of the screen after the Release Notes window / dialog is closed
     End Sub
 
@@ -149,6 +150,7 @@ Public Class Form1
             Dim f As WorkScheduleDialog
             f = New WorkScheduleDialog
             f.ShowDialog()
+            f.Dispose()
         Else
             Process.Start(SelectedTemplate) 'Start the selected Template
         End If
@@ -205,14 +207,20 @@ ErrorHandler:
         If ToolStripProgressBar1.Value = 100 Then 'when progressbar is completed ' Completes the progress bar and flips to the next action
             Timer1.Stop() 'Stops the Timer1 from running in the backend
             If ToolStripProgressBar1.Value = 100 Then 'Check to make sure the progressbar has completed. Consider this an additional check.
-                ' Under On Error Resume Next, a failed request does not end the handler, and the
-                ' statements after the failing one still run.
+                ' Under On Error Resume Next, a failed request does not end the handler: the
+                ' statements after the failing one still run, up to the check of Err below.
                 Dim versionRequest As HttpWebRequest = WebRequest.Create(ServerVersion) 'Retrieves version.txt from server.
                 Dim versionResponse As HttpWebResponse = versionRequest.GetResponse()
                 Dim versionReader As New StreamReader(versionResponse.GetResponseStream())
                 Dim versionNumberServer As String = versionReader.ReadToEnd()
+                versionResponse.Close()
+                If Err.Number <> 0 Then ' The server was not read: say so, rather than go on to a result.
+                    ToolStripStatusLabel2.Text = "Could not check for update"
+                    ToolStripProgressBar1.Visible = False
+                    Exit Sub
+                End If
                 Dim versionNumberCurrent As String = Application.ProductVersion
-                If versionNumberServer.Contains(versionNumberCurrent) Then
+                If versionNumberServer.Trim() = versionNumberCurrent Then
                     ToolStripStatusLabel2.Text = "You have the latest version!" ' This label acts as a pseudo-button and sets the text based off of the version.txt file located on the server.
                     ToolStripProgressBar1.Visible = False ' Hides the progressbar if no updates are found through the Check for Update button.
                 Else
@@ -232,7 +240,7 @@ ErrorHandler:
                             ' the download to the browser control.
                             WebBrowser1.Navigate(EmailTemplatesExecutable)
                         End If
-                        Me.Cursor = Cursors.WaitCursor
+                        Me.Cursor = Cursors.Default
                     End If
                 End If
             End If
@@ -243,15 +251,17 @@ ErrorHandler:
     ''' Does nothing but restore the cursor unless the bar is already at 100.
     ''' </summary>
     Sub CheckForUpdates() ' This subroutine checks the server version and offers to download the update.
+        On Error GoTo ErrorHandler
         If ToolStripProgressBar1.Value = 100 Then
             Dim updateRequest As HttpWebRequest = WebRequest.Create(ServerVersion)
             Dim updateResponse As HttpWebResponse = updateRequest.GetResponse()
             Dim updateReader As New StreamReader(updateResponse.GetResponseStream())
             Dim updateStatusServer As String = updateReader.ReadToEnd()
+            updateResponse.Close()
             Dim updateStatusCurrent As String = Application.ProductVersion
-            If updateStatusServer.Contains(updateStatusCurrent) Then
+            If updateStatusServer.Trim() = updateStatusCurrent Then
                 ToolStripStatusLabel2.Text = "You have the latest version!" ' Notifies user of no updates and resets Check for Update label control.
-            ElseIf updateStatusServer.Contains(updateStatusCurrent) = False Then
+            ElseIf updateStatusServer.Trim() <> updateStatusCurrent Then
                 Dim updateCheck As Integer
                 updateCheck = MessageBox.Show("An update is available. Do you wish to download now?", AppName & " Update Available", MessageBoxButtons.YesNo) ' Notifies end user of the update and gives option to update now or later.
 
@@ -268,7 +278,9 @@ ErrorHandler:
                 End If
             End If
         End If
-        ' Reached when the bar was below 100 or the server text contained the running version.
+        ' Reached when the bar was below 100, the server text was the running version or the server
+        ' could not be read; the first tick of Timer1 asks the server again and reports a failure.
+ErrorHandler:
         Me.Cursor = Cursors.Default
     End Sub
 
@@ -447,6 +459,7 @@ ErrorHandler:
         For iCounter = 0 To f.ListBox1.Items.Count - 1
             f.ListBox1.SetSelected(1, True)
         Next
+        f.Dispose()
     End Sub
 
     ''' <summary>
@@ -462,12 +475,12 @@ ErrorHandler:
 
 
     ''' <summary>
-    ''' Application.Exit also raises this event, so while MinimizeWhenClosed is on, the Exit menu
-    ''' items minimize the window as well. Minimizing then triggers Form1_SizeChanged, which hides
-    ''' the form to the tray.
+    ''' While MinimizeWhenClosed is on, the close button minimizes the window instead; the Exit menu
+    ''' items, through Application.Exit, still end the program. Minimizing then triggers
+    ''' Form1_SizeChanged, which hides the form to the tray.
     ''' </summary>
     Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
-        If My.Settings.MinimizeWhenClosed = True Then
+        If My.Settings.MinimizeWhenClosed = True AndAlso e.CloseReason = CloseReason.UserClosing Then
             Me.WindowState = FormWindowState.Minimized
             e.Cancel = True
         End If
@@ -483,6 +496,7 @@ ErrorHandler:
         Dim f As WorkScheduleDialog
         f = New WorkScheduleDialog
         f.ShowDialog()
+        f.Dispose()
     End Sub
 
     ''' <summary>
@@ -495,6 +509,7 @@ ErrorHandler:
             Dim f As WorkScheduleDialog
             f = New WorkScheduleDialog
             f.ShowDialog()
+            f.Dispose()
         End If
     End Sub
 
@@ -503,13 +518,14 @@ ErrorHandler:
     End Sub
 
     ''' <summary>
-    ''' MouseClick fires for any button, right clicks included. ShowDialog blocks, so the lines
-    ''' after it run only after ShortForm has closed or hidden itself. Under Mono, ShowDialog then
+    ''' MouseClick fires for any button; the right one opens only the tray menu. ShowDialog blocks,
+    ''' so the lines after it run only after ShortForm has closed or hidden itself. Under Mono, ShowDialog then
     ''' leaves the forms that it disabled disabled, and an Application.Exit during it (the panel's
     ''' exit, the tray menu's Exit) ends only the panel's loop, with the main window disposed; so
     ''' the forms are enabled again, or the program's loop is told to quit, as on Windows.
     ''' </summary>
     Private Sub NotifyIcon1_MouseClick(sender As Object, e As MouseEventArgs) Handles NotifyIcon1.MouseClick
+        If e.Button <> MouseButtons.Left Then Exit Sub
         Dim f As ShortForm
         f = New ShortForm
         Dim enabledForms = Application.OpenForms.Cast(Of Form).Where(Function(o) o.Enabled).ToList()
@@ -523,6 +539,7 @@ ErrorHandler:
         f.TopMost = True
         f.TopMost = False
         f.Focus()
+        f.Dispose()
     End Sub
 
 End Class

@@ -115,16 +115,16 @@ Public Class OptionsTests
             Shown(o)
             Assert.True(o.cbMinimizeWhenClosed.Checked)
         End Using
-        ' The close button, and File > Exit, which closes the window through Application.Exit.
-        For Each ending As Action(Of Form1) In {Sub(f As Form1) f.Close(), Sub(f As Form1) f.ExitToolStripMenuItem.PerformClick()}
-            Using f As New Form1
-                Shown(f)
-                ending(f)
-                Pump(300)
-                Assert.False(f.IsDisposed)
-                Assert.False(f.Visible)
-                Assert.Equal(FormWindowState.Minimized, f.WindowState)
-            End Using
-        Next
+        Using f As New Form1
+            Shown(f)
+            f.Close() ' The close button.
+            Pump(300)
+            Assert.False(f.IsDisposed)
+            Assert.False(f.Visible)
+            Assert.Equal(FormWindowState.Minimized, f.WindowState)
+            f.ExitToolStripMenuItem.PerformClick() ' File > Exit still ends the program.
+            Pump(300)
+            Assert.True(f.IsDisposed)
+        End Using
     End Sub
 End Class

@@ -31,9 +31,6 @@ Public Class UpdateTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         server.Close()
-        ' The program leaves its responses open: let them go now rather than while Mono unloads the tests.
-        GC.Collect()
-        GC.WaitForPendingFinalizers()
     End Sub
 
     ''' <summary>Pumps until the status label shows text, for at most ten seconds.</summary>
@@ -53,6 +50,11 @@ Public Class UpdateTests
             Assert.Equal("You have the latest version!", f.ToolStripStatusLabel2.Text)
             Assert.Equal(100, f.ToolStripProgressBar1.Value)
             Assert.Equal(1, asked)
+            ' Checked again with the server gone: said, not taken for the latest version.
+            server.Stop()
+            f.ToolStripStatusLabel2.PerformClick()
+            WaitFor(f, "Could not check for update")
+            Assert.Equal("Could not check for update", f.ToolStripStatusLabel2.Text)
         End Using
     End Sub
 
