@@ -15,34 +15,35 @@ Public Class WorkScheduleDialog
             cbThursday.Items.AddRange(My.Settings.WorkingLocations.ToArray)
             cbFriday.Items.AddRange(My.Settings.WorkingLocations.ToArray)
 
-            ' An empty setting means no day was ever chosen, so the first location is selected.
-            ' Otherwise the setting holds the index text that cbMonday_SelectedIndexChanged
-            ' stored, and it is converted back to an Integer.
-            If My.Settings.Monday = "" Then
+            ' An empty setting means no day was ever chosen, so the first location is selected, as
+            ' it is when the saved index is past the list (locations deleted since). Otherwise the
+            ' setting holds the index text that cbMonday_SelectedIndexChanged stored, and it is
+            ' converted back to an Integer.
+            If My.Settings.Monday = "" OrElse My.Settings.Monday >= cbMonday.Items.Count Then
                 cbMonday.SelectedIndex = 0
             Else
                 cbMonday.SelectedIndex = My.Settings.Monday
             End If
 
-            If My.Settings.Tuesday = "" Then
+            If My.Settings.Tuesday = "" OrElse My.Settings.Tuesday >= cbTuesday.Items.Count Then
                 cbTuesday.SelectedIndex = 0
             Else
                 cbTuesday.SelectedIndex = My.Settings.Tuesday
             End If
 
-            If My.Settings.Wednesday = "" Then
+            If My.Settings.Wednesday = "" OrElse My.Settings.Wednesday >= cbWednesday.Items.Count Then
                 cbWednesday.SelectedIndex = 0
             Else
                 cbWednesday.SelectedIndex = My.Settings.Wednesday
             End If
 
-            If My.Settings.Thursday = "" Then
+            If My.Settings.Thursday = "" OrElse My.Settings.Thursday >= cbThursday.Items.Count Then
                 cbThursday.SelectedIndex = 0
             Else
                 cbThursday.SelectedIndex = My.Settings.Thursday
             End If
 
-            If My.Settings.Friday = "" Then
+            If My.Settings.Friday = "" OrElse My.Settings.Friday >= cbFriday.Items.Count Then
                 cbFriday.SelectedIndex = 0
             Else
                 cbFriday.SelectedIndex = My.Settings.Friday
@@ -121,6 +122,10 @@ Public Class WorkScheduleDialog
 
         Catch exp As Exception
             MessageBox.Show(exp.Message)
+            ' Nothing is sent or saved without all the checked recipients.
+            oNS.Logoff()
+            Me.Cursor = Cursors.Default
+            Exit Sub
         Finally
             ' Release the COM references even when adding a recipient throws.
             If Not IsNothing(objRecipient) Then
@@ -211,10 +216,9 @@ Public Class WorkScheduleDialog
             recipient.Type = Outlook.OlMeetingRecipientType.olRequired
             appointment.MeetingStatus = Outlook.OlMeetingStatus.olMeeting
             appointment.Subject = meetingTitle
-            ' Start and end are built on today's date from the time strings. meetingDate is only
-            ' checked with IsDate, and its value is not used.
-            appointment.Start = (CStr(Date.Today) & " " & CStr(startTime))
-            appointment.End = (CStr(Date.Today) & " " & CStr(endTime))
+            ' Start and end are built on the date part of meetingDate from the time strings.
+            appointment.Start = (CStr(DateValue(meetingDate)) & " " & CStr(startTime))
+            appointment.End = (CStr(DateValue(meetingDate)) & " " & CStr(endTime))
 
 
             ' Send only when every recipient resolves. Otherwise show the item so the user can
@@ -319,11 +323,11 @@ Public Class WorkScheduleDialog
             Case False
                 cbSaturday.Enabled = False
                 cbSunday.Enabled = False
-                My.Settings.Sunday = False
+                My.Settings.Weekend = False
             Case True
                 cbSaturday.Enabled = True
                 cbSunday.Enabled = True
-                My.Settings.Sunday = True
+                My.Settings.Weekend = True
         End Select
         My.Settings.Save()
     End Sub
@@ -332,6 +336,7 @@ Public Class WorkScheduleDialog
         My.Settings.CameFromScheduleDialog = True
         Dim opt As New Options
         opt.ShowDialog()
+        opt.Dispose()
     End Sub
 
     Private Sub btnSelectAll_Click(sender As Object, e As EventArgs)

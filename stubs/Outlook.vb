@@ -29,9 +29,17 @@ Namespace Microsoft.Office.Interop.Outlook
         Public Function CreateItem(itemType As OlItemType) As Object
             Return New AppointmentItem()
         End Function
+
+        Public ReadOnly Property Session As [NameSpace]
+            Get
+                Return New [NameSpace] With {.Application = Me}
+            End Get
+        End Property
     End Class
 
     Public Class [NameSpace]
+        Public Property Application As Application
+
         Public Sub Logon(Optional profile As Object = Nothing, Optional password As Object = Nothing, Optional showDialog As Object = Nothing, Optional newSession As Object = Nothing)
         End Sub
 

@@ -74,8 +74,18 @@ Public Class ScheduleTests
     End Sub
 
     <Fact>
-    Sub DialogOpensAfterAllLocationsWereDeleted()
+    Sub DialogOpensAfterLocationsWereDeleted()
         SaveSchedule()
+        OpenSchedule(Sub(d) d.cbWednesday.SelectedIndex = 1)
+        Using o As New Options
+            Shown(o)
+            o.ListBox1.SelectedIndex = 1
+            o.listWorkingLocations.SelectedIndex = 1
+            o.btnDeleteSelection.PerformClick() ' Home, Wednesday's choice.
+        End Using
+        Dim chosen = -1
+        OpenSchedule(Sub(d) chosen = d.cbWednesday.SelectedIndex)
+        Assert.Equal(0, chosen)
         Using o As New Options
             Shown(o)
             o.ListBox1.SelectedIndex = 1
@@ -84,5 +94,15 @@ Public Class ScheduleTests
         Dim boxes = -1
         OpenSchedule(Sub(d) boxes = d.cbMonday.Items.Count)
         Assert.Equal(0, boxes)
+    End Sub
+
+    <Fact>
+    Sub OneAttendeeMeetingIsOnTheGivenDate()
+        Dim out = ""
+        Using d As New WorkScheduleDialog With {.OutlookApp = New Microsoft.Office.Interop.Outlook.Application}
+            out = Output(Sub() d.CreateAppointmentWithAttendees("Review", "2027-01-05", "10:00", "11:00", "ann@team.example"))
+        End Using
+        Assert.StartsWith("Outlook: appointment sent", out)
+        Assert.Contains("  Start: " & New Date(2027, 1, 5, 10, 0, 0).ToString() & Environment.NewLine & "  End: " & New Date(2027, 1, 5, 11, 0, 0).ToString(), out)
     End Sub
 End Class
