@@ -25,8 +25,9 @@ Public Class Options
         txtLocation.Text = My.Settings.EmailLocation
         If My.Settings.EmailSubject = "" Then
             ' Assigning this raises txtSubject_TextChanged, which stores the example text as
-            ' EmailSubject.
+            ' EmailSubject; the setting is emptied again, as the example is no subject.
             txtSubject.Text = "(ex: John's Work Schedule for:  )"
+            My.Settings.EmailSubject = ""
         Else
             txtSubject.Text = My.Settings.EmailSubject
         End If
@@ -54,13 +55,17 @@ Public Class Options
         If cbStartWithWindows.Checked Then
             ' Windows starts every value under the current user's Run key at logon. The value is
             ' named after ProductName and holds the executable path.
-            My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True).SetValue(Application.ProductName, Application.ExecutablePath)
+            Using runKey = My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
+                runKey.SetValue(Application.ProductName, Application.ExecutablePath)
+            End Using
             My.Settings.StartWithWindows = True
         End If
 
         If cbStartWithWindows.Checked = False Then
             ' Passing False means no exception is thrown if the value is already absent.
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True).DeleteValue(Application.ProductName, False)
+            Using runKey = My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
+                runKey.DeleteValue(Application.ProductName, False)
+            End Using
             My.Settings.StartWithWindows = False
         End If
     End Sub

@@ -3,9 +3,9 @@ Public Class ShortForm
         Me.Visible = False
         Me.Icon = My.Resources.EmailTemplates
         Me.Text = Form1.AppName
-        Dim lStartPoint As Integer = Screen.PrimaryScreen.WorkingArea.Width
+        Dim lStartPoint As Integer = Screen.PrimaryScreen.WorkingArea.Right
         ' Fixed y, so the bottom edge sits on the bottom of the working area, above the taskbar.
-        Dim lEndPoint As Integer = Screen.PrimaryScreen.WorkingArea.Height - Me.Height
+        Dim lEndPoint As Integer = Screen.PrimaryScreen.WorkingArea.Bottom - Me.Height
         ' Placed where the slide-in from the right edge that was here ended: the right edge on the
         ' working area's right edge (a 1920-pixel-wide working area and the 240-pixel designer width
         ' give x 1680); the panel was hidden while it slid. Under Mono, each step, and the size
@@ -153,6 +153,7 @@ ErrorHandler:
         Me.Hide()
         Dim WorkScheduleDialog As New WorkScheduleDialog
         WorkScheduleDialog.ShowDialog()
+        WorkScheduleDialog.Dispose()
     End Sub
 
     Private Sub picRequestTemplate_Click(sender As Object, e As EventArgs) Handles picRequestTemplate.Click
