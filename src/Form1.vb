@@ -519,10 +519,10 @@ ErrorHandler:
 
     ''' <summary>
     ''' MouseClick fires for any button; the right one opens only the tray menu. ShowDialog blocks,
-    ''' so the lines after it run only after ShortForm has closed or hidden itself. Under Mono, ShowDialog then
-    ''' leaves the forms that it disabled disabled, and an Application.Exit during it (the panel's
-    ''' exit, the tray menu's Exit) ends only the panel's loop, with the main window disposed; so
-    ''' the forms are enabled again, or the program's loop is told to quit, as on Windows.
+    ''' so the lines after it run only after ShortForm has closed or hidden itself. Under Mono,
+    ''' ShowDialog then leaves the forms that it disabled disabled, and an Application.Exit during it
+    ''' (the panel's exit, the tray menu's Exit) ends only the panel's loop, with the main window
+    ''' disposed; so the forms are enabled again, or the program's loop is told to quit, as on Windows.
     ''' </summary>
     Private Sub NotifyIcon1_MouseClick(sender As Object, e As MouseEventArgs) Handles NotifyIcon1.MouseClick
         If e.Button <> MouseButtons.Left Then Exit Sub
