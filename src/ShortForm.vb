@@ -10,7 +10,7 @@ Public Class ShortForm
         ' working area's right edge (a 1920-pixel-wide working area and the 240-pixel designer width
         ' give x 1680); the panel was hidden while it slid. Under Mono, each step, and the size
         ' beyond MaximumSize that its autoscaling gives, came back late from the window manager as a
-        ' move by the user, which closed the tray menu that a right click opens with the panel.
+        ' move by the user, which closes any open menu, the tray menu among them.
         Me.Location = New Point(lStartPoint - Me.Width, lEndPoint)
         Me.Size = Me.MaximumSize
         Me.Visible = True
