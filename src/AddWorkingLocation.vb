@@ -1,6 +1,6 @@
 Public Class AddWorkingLocation
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Options.listWorkingLocations.Items.Add(txtWorkingLocation.Text.ToString)
+        Options.listWorkingLocations.Items.Add(txtWorkingLocation.Text)
         ' Copies the whole list after the add, so the saved settings include the new entry.
         My.Settings.WorkingLocations = New ArrayList(Options.listWorkingLocations.Items)
         My.Settings.Save()

@@ -148,8 +148,8 @@ Public Class WorkScheduleDialog
             "Wed: " & cbWednesday.Text & vbNewLine &
             "Thu: " & cbThursday.Text & vbNewLine &
             "Fri: " & cbFriday.Text & vbNewLine
-        oAppointmentItem.Start = Convert.ToDateTime(DateTimePicker1.Value)
-        oAppointmentItem.End = Convert.ToDateTime(DateTimePicker2.Value)
+        oAppointmentItem.Start = DateTimePicker1.Value
+        oAppointmentItem.End = DateTimePicker2.Value
         oAppointmentItem.AllDayEvent = True
         oAppointmentItem.ReminderSet = False
         oAppointmentItem.ReminderMinutesBeforeStart = 0
@@ -217,8 +217,8 @@ Public Class WorkScheduleDialog
             appointment.MeetingStatus = Outlook.OlMeetingStatus.olMeeting
             appointment.Subject = meetingTitle
             ' Start and end are built on the date part of meetingDate from the time strings.
-            appointment.Start = (CStr(DateValue(meetingDate)) & " " & CStr(startTime))
-            appointment.End = (CStr(DateValue(meetingDate)) & " " & CStr(endTime))
+            appointment.Start = CStr(DateValue(meetingDate)) & " " & startTime
+            appointment.End = CStr(DateValue(meetingDate)) & " " & endTime
 
 
             ' Send only when every recipient resolves. Otherwise show the item so the user can
@@ -276,7 +276,7 @@ Public Class WorkScheduleDialog
         Me.txtRecipients.Text = ""
         ' The settings hold an ArrayList, so the items are copied into a new one and saved after
         ' every change.
-        My.Settings.EmailRecipients = New ArrayList((CheckedListBox1.Items))
+        My.Settings.EmailRecipients = New ArrayList(CheckedListBox1.Items)
         My.Settings.Save()
     End Sub
 
