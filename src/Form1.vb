@@ -49,7 +49,6 @@ Public Class Form1
         ToolStripProgressBar1.Visible = False 'Hides the progress bar until called
 
 
-        ToolStripStatusLabel2.Text = ToolStripStatusLabel2.Text
         ToolStripStatusLabel1.Text = "Current Version: " & Application.ProductVersion 'Sets the Status Bar / Label text to the version
 
         If My.Settings.StartMinimized = True Then 'If setting is true, minimize the program on load
@@ -504,8 +503,7 @@ ErrorHandler:
     ''' button.
     ''' </summary>
     Private Sub ListBox1_DoubleClick(sender As Object, e As EventArgs) Handles ListBox1.DoubleClick
-        Dim selectedIndex As Integer = ListBox1.SelectedIndex
-        If selectedIndex = 6 Then
+        If ListBox1.SelectedIndex = 6 Then
             Dim f As WorkScheduleDialog
             f = New WorkScheduleDialog
             f.ShowDialog()
