@@ -21,11 +21,11 @@ Public Class ReleaseNotes
             .Navigate("https://help.example/Help/Tools/ReleaseNotes.html?option=emails")
         End With
 
-        ' The multiline box breaks lines only on CR LF, hence Chr(13) + Chr(10).
+        ' The multiline box breaks lines only on CR LF, hence vbCrLf.
         txtAbout.Text = "Email Templates" + _
-            Chr(13) + Chr(10) + "Version " + Application.ProductVersion + _
-            Chr(13) + Chr(10) + "© 2016 Example Software" + _
-            Chr(13) + Chr(10) + "All rights reserved."
+            vbCrLf + "Version " + Application.ProductVersion + _
+            vbCrLf + "© 2016 Example Software" + _
+            vbCrLf + "All rights reserved."
         Me.CenterToParent()
     End Sub
 
