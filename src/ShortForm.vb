@@ -3,15 +3,15 @@ Public Class ShortForm
         Me.Visible = False
         Me.Icon = My.Resources.EmailTemplates
         Me.Text = Form1.AppName
-        Dim lStartPoint As Integer = Screen.PrimaryScreen.WorkingArea.Right
+        Dim lRight As Integer = Screen.PrimaryScreen.WorkingArea.Right
         ' Fixed y, so the bottom edge sits on the bottom of the working area, above the taskbar.
-        Dim lEndPoint As Integer = Screen.PrimaryScreen.WorkingArea.Bottom - Me.Height
+        Dim lTop As Integer = Screen.PrimaryScreen.WorkingArea.Bottom - Me.Height
         ' Placed where the slide-in from the right edge that was here ended: the right edge on the
         ' working area's right edge (a 1920-pixel-wide working area and the 240-pixel designer width
         ' give x 1680); the panel was hidden while it slid. Under Mono, each step, and the size
         ' beyond MaximumSize that its autoscaling gives, came back late from the window manager as a
         ' move by the user, which closes any open menu, the tray menu among them.
-        Me.Location = New Point(lStartPoint - Me.Width, lEndPoint)
+        Me.Location = New Point(lRight - Me.Width, lTop)
         Me.Size = Me.MaximumSize
         Me.Visible = True
     End Sub

@@ -180,18 +180,18 @@ Public Class WorkScheduleDialog
         oAppointmentItem = Nothing
 
         Me.Cursor = Me.DefaultCursor
-        Dim message As String = "Your meeting request has been created!" & vbNewLine &
+        Dim messageSaved As String = "Your meeting request has been created!" & vbNewLine &
             "Your schedule has been saved to your calendar. You will need to open it and click Send in order for the recipients to receive it."
 
-        Dim message3 As String = "Your meeting request has been created!" & vbNewLine &
+        Dim messageSent As String = "Your meeting request has been created!" & vbNewLine &
             "Your schedule has been automatically sent to all recipients."
 
         If RadioButton1.Checked = True Then
-            MsgBox(message3, vbOKOnly, "Appointment Created!")
+            MsgBox(messageSent, vbOKOnly, "Appointment Created!")
         End If
 
         If RadioButton2.Checked = True Then
-            MsgBox(message, vbOKOnly, "Appointment Created!")
+            MsgBox(messageSaved, vbOKOnly, "Appointment Created!")
         End If
 
         Me.Close()
